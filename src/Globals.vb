@@ -18,7 +18,7 @@ Module Globals
    'dient der Erwiterung für eine schnellen Wechselkonfig
    Public ConnectionFilename As String = ""
 
-   'Datenbank-Anschluss (clsConnectionProvider -> ConnectionProvider.vb)
+   'Datenbank-Anschluss
    Public conn As New clsConnectionProvider
 
    Public Connection_Overwritten As Boolean = False
